@@ -1,0 +1,56 @@
+Imports System.Threading
+Imports System.Windows.Forms
+Imports Xunit
+
+Public Class LauncherTests
+
+    ' Starts the program through its entry point on its own thread, hands the main form to
+    ' onOpen once it is shown, and returns whether the program ended within the time given.
+    Private Shared Function RunProgram(onOpen As Action(Of Form)) As Boolean
+        Dim program As New Thread(
+            Sub()
+                Dim shown As EventHandler = Nothing
+                shown = Sub()
+                            RemoveHandler Application.Idle, shown
+                            onOpen(Application.OpenForms(0))
+                        End Sub
+                AddHandler Application.Idle, shown
+                GetType(RV_launcher.Form1).Assembly.EntryPoint.Invoke(Nothing, {New String() {}})
+            End Sub)
+        program.SetApartmentState(ApartmentState.STA)
+        program.Start()
+        Return program.Join(TimeSpan.FromSeconds(30))
+    End Function
+
+    Private Shared Function ButtonOf(form As Form, text As String) As Button
+        Return form.Controls.OfType(Of Button)().Single(Function(b) b.Text = text)
+    End Function
+
+    <Fact>
+    Public Sub StartOpensForm1WithItsResources()
+        Dim opened As Form = Nothing
+        Dim buttons As String() = Nothing
+        Dim pictures As Boolean
+        Assert.True(RunProgram(Sub(form)
+                                   opened = form
+                                   buttons = form.Controls.OfType(Of Button)().Select(Function(b) b.Text).OrderBy(Function(t) t).ToArray()
+                                   pictures = form.BackgroundImage IsNot Nothing AndAlso form.Controls.OfType(Of PictureBox)().Single().Image IsNot Nothing
+                                   form.Close()
+                               End Sub))
+        Assert.IsType(Of RV_launcher.Form1)(opened)
+        Assert.Equal("RealVision Launcher", opened.Text)
+        Assert.Equal({"EXIT", "INSTALL", "SET INI", "TUTORIAL", "UNINSTALL", "VIDEOS"}, buttons)
+        Assert.True(pictures)
+    End Sub
+
+    <Fact>
+    Public Sub ExitClosesTheWindowAndEndsTheProgram()
+        Dim opened As Form = Nothing
+        Assert.True(RunProgram(Sub(form)
+                                   opened = form
+                                   ButtonOf(form, "EXIT").PerformClick()
+                               End Sub))
+        Assert.True(opened.IsDisposed)
+    End Sub
+
+End Class
