@@ -1,3 +1,4 @@
+Imports System.IO
 Imports System.Threading
 Imports System.Windows.Forms
 Imports Xunit
@@ -51,6 +52,26 @@ Public Class LauncherTests
                                    ButtonOf(form, "EXIT").PerformClick()
                                End Sub))
         Assert.True(opened.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub ScriptButtonsStartTheirScriptsInTheWorkingDirectory()
+        Dim folder = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c)
+        Dim log = Path.Combine(folder, "RV_scripts.log")
+        File.Delete(log)
+        Environment.CurrentDirectory = folder
+        Assert.True(RunProgram(Sub(form)
+                                   For Each caption In {"INSTALL", "UNINSTALL", "SET INI", "EXIT"}
+                                       ButtonOf(form, caption).PerformClick()
+                                   Next
+                               End Sub))
+        Dim expected = {"RV_INIeditor.vbe", "RV_install.vbe", "RV_uninstall.vbe"}.Select(Function(n) n & " started in " & folder).ToArray()
+        Dim waited = 0
+        While waited < 10000 AndAlso (Not File.Exists(log) OrElse File.ReadAllLines(log).Length < 3)
+            Thread.Sleep(100)
+            waited += 100
+        End While
+        Assert.Equal(expected, File.ReadAllLines(log).OrderBy(Function(l) l, StringComparer.Ordinal).ToArray())
     End Sub
 
 End Class
