@@ -1,18 +1,18 @@
 Public Class Form1
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
-        ' The relative script name resolves against the current working directory and opens
+        ' The script name resolves against the launcher's own folder and opens
         ' through its shell association. A missing file makes Process.Start throw.
-        Process.Start("RV_install.vbe")
+        Process.Start(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "RV_install.vbe"))
 
     End Sub
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
-        Process.Start("RV_uninstall.vbe")
+        Process.Start(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "RV_uninstall.vbe"))
     End Sub
 
     Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
-        Process.Start("RV_INIeditor.vbe")
+        Process.Start(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "RV_INIeditor.vbe"))
     End Sub
 
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click

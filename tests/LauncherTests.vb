@@ -55,10 +55,9 @@ Public Class LauncherTests
     End Sub
 
     <Fact>
-    Public Sub ScriptButtonsStartTheirScriptsInTheWorkingDirectory()
-        Dim folder = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c)
+    Public Sub ScriptButtonsStartTheScriptsBesideTheLauncherFromAnotherWorkingDirectory()
+        Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
         Dim log = Path.Combine(folder, "RV_scripts.log")
-        File.Delete(log)
         Environment.CurrentDirectory = folder
         Assert.True(RunProgram(Sub(form)
                                    For Each caption In {"INSTALL", "UNINSTALL", "SET INI", "EXIT"}
